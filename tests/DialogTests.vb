@@ -81,3 +81,15 @@ Public Class UpdateCheckTests
         Assert.StartsWith("The update check failed: ", CheckAgainst("<html>Not found</html>"))
     End Sub
 End Class
+
+Public Class HelpTests
+    <Fact>
+    Public Sub HelpWindowShowsTheHelpText()
+        Using Help As New FormHelp()
+            Help.Show()
+            Assert.StartsWith(GetType(FormHelp).Assembly.GetCustomAttribute(Of AssemblyTitleAttribute)().Title & " converts CSV files", Help.RichTextBoxHelp.Text)
+            Assert.Contains("Check for Program Update", Help.RichTextBoxHelp.Text)
+            Assert.True(Help.RichTextBoxHelp.ReadOnly)
+        End Using
+    End Sub
+End Class
