@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ' Forms are created on the test threads, so the tests run one at a time.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
